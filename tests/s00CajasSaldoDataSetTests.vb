@@ -1,9 +1,3 @@
-Imports System.Data
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Schema
-Imports System.Xml.Serialization
-
 Public Class s00CajasSaldoDataSetTests
 
     Private Shared ReadOnly Fecha As New Date(2026, 12, 1)
